@@ -40,10 +40,10 @@ Public Class SPC_Sprach_DLLTests
         Assert.Equal("German", dll.LoadText(101))
 
         Dim comInterface = GetType(SPC_Sprach_DLL).GetInterface("_SPC_Sprach_DLL")
-        Assert.Equal(New Guid(SPC_Sprach_DLL.InterfaceId), comInterface.GUID)
+        Assert.Equal(New Guid("7fe068a0-29ba-4d18-b27d-516ee3cf0ffe"), comInterface.GUID)
         Assert.NotNull(comInterface.GetMethod("IniDLL"))
         Assert.NotNull(comInterface.GetMethod("LoadText"))
-        Assert.Equal(New Guid(SPC_Sprach_DLL.ClassId), GetType(SPC_Sprach_DLL).GUID)
+        Assert.Equal(New Guid("6d730df6-b998-4054-ab14-6cd403ec1713"), GetType(SPC_Sprach_DLL).GUID)
     End Sub
 
 End Class
